@@ -44,13 +44,12 @@ Public Class Form1
 
         ' Swapping two positions keeps the array a permutation of 1 to 15, even when R1 equals R2.
         ' Int(Rnd() * 15) always gives 0 to 14.
+        ' Randomize without an argument seeds once from the system timer for all three shuffles.
+        Randomize()
         For iLoop = 0 To 50
             Q = 0
             P = 0
-            ' Randomize without an argument reseeds from the system timer before each draw.
-            Randomize()
             R1 = Int(Rnd() * 15)
-            Randomize()
             R2 = Int(Rnd() * 15)
 
             Q = B_Array(R1)
@@ -63,9 +62,7 @@ Public Class Form1
         For iLoop = 0 To 50
             Q = 0
             P = 0
-            Randomize()
             R1 = Int(Rnd() * 15)
-            Randomize()
             R2 = Int(Rnd() * 15)
 
             Q = C_Array(R1)
@@ -78,9 +75,7 @@ Public Class Form1
         For iLoop = 0 To 50
             Q = 0
             P = 0
-            Randomize()
             R1 = Int(Rnd() * 15)
-            Randomize()
             R2 = Int(Rnd() * 15)
 
             Q = D_Array(R1)
