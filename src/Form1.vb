@@ -30,7 +30,6 @@ Public Class Form1
     ''' </summary>
     Private Sub ReSetting()
         Dim iLoop As Integer
-        Dim iLoop2 As Integer
         Dim R1 As Integer
         Dim R2 As Integer
         Dim Q As Integer
@@ -125,7 +124,6 @@ Public Class Form1
         Dim B_Num As Integer
         Dim flgD As Boolean
         Dim C_Num As Integer
-        Dim flgE As Boolean
         Dim D_Num As Integer
 
         ' Counted before scoring so that the fifteenth call ends the game below.
