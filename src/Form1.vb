@@ -22,7 +22,7 @@ Public Class Form1
     ''' Pot of collision penalties. It keeps growing through drawn rounds and is emptied only when
     ''' someone wins.
     ''' </summary>
-    Dim FrowPoint As Integer = 0
+    Dim PotPoint As Integer = 0
 
     ''' <summary>
     ''' Deals each opponent a shuffled hand of 1 to 15, resets the round count and enables all
@@ -302,7 +302,7 @@ Public Class Form1
             A_Point = A_Point - 2000
             flgB = True
             B_Point = B_Point - 2000
-            FrowPoint = FrowPoint + 4500 + A_Num * B_Num
+            PotPoint = PotPoint + 4500 + A_Num * B_Num
         End If
 
         If A_Num = C_Num Then
@@ -310,7 +310,7 @@ Public Class Form1
             A_Point = A_Point - 2000
             flgC = True
             C_Point = C_Point - 2000
-            FrowPoint = FrowPoint + 4500 + A_Num * C_Num
+            PotPoint = PotPoint + 4500 + A_Num * C_Num
         End If
 
         If A_Num = D_Num Then
@@ -318,7 +318,7 @@ Public Class Form1
             A_Point = A_Point - 2000
             flgD = True
             D_Point = D_Point - 2000
-            FrowPoint = FrowPoint + 4500 + A_Num * D_Num
+            PotPoint = PotPoint + 4500 + A_Num * D_Num
         End If
 
         If B_Num = C_Num Then
@@ -326,7 +326,7 @@ Public Class Form1
             B_Point = B_Point - 2000
             flgC = True
             C_Point = C_Point - 2000
-            FrowPoint = FrowPoint + 4500 + B_Num * C_Num
+            PotPoint = PotPoint + 4500 + B_Num * C_Num
         End If
 
         If B_Num = D_Num Then
@@ -334,7 +334,7 @@ Public Class Form1
             B_Point = B_Point - 2000
             flgD = True
             D_Point = D_Point - 2000
-            FrowPoint = FrowPoint + 4500 + B_Num * D_Num
+            PotPoint = PotPoint + 4500 + B_Num * D_Num
         End If
 
         If C_Num = D_Num Then
@@ -342,7 +342,7 @@ Public Class Form1
             C_Point = C_Point - 2000
             flgD = True
             D_Point = D_Point - 2000
-            FrowPoint = FrowPoint + 4500 + C_Num * D_Num
+            PotPoint = PotPoint + 4500 + C_Num * D_Num
         End If
 
         ' A side in any collision is zeroed so it cannot win, since 0 sorts below every card.
@@ -384,63 +384,63 @@ Public Class Form1
                     ' The winner takes 3000 plus the whole pot, minus ten times the winning card.
                     ' The other three sides pay 1000 each, collided sides included. With an empty
                     ' pot, a win with 12 gives +2880 and a win with 1 gives +2990.
-                    A_Point = A_Point + 3000 + FrowPoint - (A_Num * 10)
+                    A_Point = A_Point + 3000 + PotPoint - (A_Num * 10)
                     B_Point = B_Point - 1000
                     C_Point = C_Point - 1000
                     D_Point = D_Point - 1000
-                    FrowPoint = 0
+                    PotPoint = 0
                     MsgBox("あなたの勝ちです", MsgBoxStyle.Information)
                 ElseIf B_Num = 1 Then
                     A_Point = A_Point - 1000
-                    B_Point = B_Point + 3000 + FrowPoint - (B_Num * 10)
+                    B_Point = B_Point + 3000 + PotPoint - (B_Num * 10)
                     C_Point = C_Point - 1000
                     D_Point = D_Point - 1000
-                    FrowPoint = 0
+                    PotPoint = 0
                     MsgBox("相手１の勝ちです", MsgBoxStyle.Information)
                 ElseIf C_Num = 1 Then
                     A_Point = A_Point - 1000
                     B_Point = B_Point - 1000
-                    C_Point = C_Point + 3000 + FrowPoint - (C_Num * 10)
+                    C_Point = C_Point + 3000 + PotPoint - (C_Num * 10)
                     D_Point = D_Point - 1000
-                    FrowPoint = 0
+                    PotPoint = 0
                     MsgBox("相手２の勝ちです", MsgBoxStyle.Information)
                 ElseIf D_Num = 1 Then
                     A_Point = A_Point - 1000
                     B_Point = B_Point - 1000
                     C_Point = C_Point - 1000
-                    D_Point = D_Point + 3000 + FrowPoint - (D_Num * 10)
-                    FrowPoint = 0
+                    D_Point = D_Point + 3000 + PotPoint - (D_Num * 10)
+                    PotPoint = 0
                     MsgBox("相手３の勝ちです", MsgBoxStyle.Information)
                 End If
             Else
 
                 If A_Num = ray(0) Then
-                    A_Point = A_Point + 3000 + FrowPoint - (A_Num * 10)
+                    A_Point = A_Point + 3000 + PotPoint - (A_Num * 10)
                     B_Point = B_Point - 1000
                     C_Point = C_Point - 1000
                     D_Point = D_Point - 1000
-                    FrowPoint = 0
+                    PotPoint = 0
                     MsgBox("あなたの勝ちです", MsgBoxStyle.Information)
                 ElseIf B_Num = ray(0) Then
                     A_Point = A_Point - 1000
-                    B_Point = B_Point + 3000 + FrowPoint - (B_Num * 10)
+                    B_Point = B_Point + 3000 + PotPoint - (B_Num * 10)
                     C_Point = C_Point - 1000
                     D_Point = D_Point - 1000
-                    FrowPoint = 0
+                    PotPoint = 0
                     MsgBox("相手１の勝ちです", MsgBoxStyle.Information)
                 ElseIf C_Num = ray(0) Then
                     A_Point = A_Point - 1000
                     B_Point = B_Point - 1000
-                    C_Point = C_Point + 3000 + FrowPoint - (C_Num * 10)
+                    C_Point = C_Point + 3000 + PotPoint - (C_Num * 10)
                     D_Point = D_Point - 1000
-                    FrowPoint = 0
+                    PotPoint = 0
                     MsgBox("相手２の勝ちです", MsgBoxStyle.Information)
                 ElseIf D_Num = ray(0) Then
                     A_Point = A_Point - 1000
                     B_Point = B_Point - 1000
                     C_Point = C_Point - 1000
-                    D_Point = D_Point + 3000 + FrowPoint - (D_Num * 10)
-                    FrowPoint = 0
+                    D_Point = D_Point + 3000 + PotPoint - (D_Num * 10)
+                    PotPoint = 0
                     MsgBox("相手３の勝ちです", MsgBoxStyle.Information)
                 End If
 
