@@ -369,17 +369,17 @@ Public Class Form1
         Else
             ' The array has five slots. The extra slot stays 0 and, after the descending sort,
             ' always ends up in slot 4. Any two equal numbers set both flags, so the nonzero
-            ' values here are always distinct and only one side can match ray(0).
-            Dim ray(4) As Integer
-            ray(0) = A_Num
-            ray(1) = B_Num
-            ray(2) = C_Num
-            ray(3) = D_Num
-            Array.Sort(ray)
-            Array.Reverse(ray)
+            ' values here are always distinct and only one side can match SortedNums(0).
+            Dim SortedNums(4) As Integer
+            SortedNums(0) = A_Num
+            SortedNums(1) = B_Num
+            SortedNums(2) = C_Num
+            SortedNums(3) = D_Num
+            Array.Sort(SortedNums)
+            Array.Reverse(SortedNums)
             ' The 1-beats-15 branch runs only when 15 is the top value and 1 sits in slot 1 or
             ' slot 3 of the descending array. In that branch exactly one side holds 1.
-            If (ray(0) = 15 And ray(1) = 1) Or (ray(0) = 15 And ray(3) = 1) Then
+            If (SortedNums(0) = 15 And SortedNums(1) = 1) Or (SortedNums(0) = 15 And SortedNums(3) = 1) Then
                 If A_Num = 1 Then
                     ' The winner takes 3000 plus the whole pot, minus ten times the winning card.
                     ' The other three sides pay 1000 each, collided sides included. With an empty
@@ -414,28 +414,28 @@ Public Class Form1
                 End If
             Else
 
-                If A_Num = ray(0) Then
+                If A_Num = SortedNums(0) Then
                     A_Point = A_Point + 3000 + PotPoint - (A_Num * 10)
                     B_Point = B_Point - 1000
                     C_Point = C_Point - 1000
                     D_Point = D_Point - 1000
                     PotPoint = 0
                     MsgBox("あなたの勝ちです", MsgBoxStyle.Information)
-                ElseIf B_Num = ray(0) Then
+                ElseIf B_Num = SortedNums(0) Then
                     A_Point = A_Point - 1000
                     B_Point = B_Point + 3000 + PotPoint - (B_Num * 10)
                     C_Point = C_Point - 1000
                     D_Point = D_Point - 1000
                     PotPoint = 0
                     MsgBox("相手１の勝ちです", MsgBoxStyle.Information)
-                ElseIf C_Num = ray(0) Then
+                ElseIf C_Num = SortedNums(0) Then
                     A_Point = A_Point - 1000
                     B_Point = B_Point - 1000
                     C_Point = C_Point + 3000 + PotPoint - (C_Num * 10)
                     D_Point = D_Point - 1000
                     PotPoint = 0
                     MsgBox("相手２の勝ちです", MsgBoxStyle.Information)
-                ElseIf D_Num = ray(0) Then
+                ElseIf D_Num = SortedNums(0) Then
                     A_Point = A_Point - 1000
                     B_Point = B_Point - 1000
                     C_Point = C_Point - 1000
@@ -454,21 +454,21 @@ Public Class Form1
         Label4.Text = D_Point
 
         If T_Count = 15 Then
-            Dim wray(3) As Integer
-            wray(0) = A_Point
-            wray(1) = B_Point
-            wray(2) = C_Point
-            wray(3) = D_Point
+            Dim SortedPoints(3) As Integer
+            SortedPoints(0) = A_Point
+            SortedPoints(1) = B_Point
+            SortedPoints(2) = C_Point
+            SortedPoints(3) = D_Point
             ' Ties are resolved in the player's favour, because the higher rank is checked first.
-            Array.Sort(wray)
-            Array.Reverse(wray)
-            If wray(0) = A_Point Then
+            Array.Sort(SortedPoints)
+            Array.Reverse(SortedPoints)
+            If SortedPoints(0) = A_Point Then
                 MsgBox("全局終了です。あなたは１位でした", MsgBoxStyle.Information)
-            ElseIf wray(1) = A_Point Then
+            ElseIf SortedPoints(1) = A_Point Then
                 MsgBox("全局終了です。あなたは２位でした", MsgBoxStyle.Information)
-            ElseIf wray(2) = A_Point Then
+            ElseIf SortedPoints(2) = A_Point Then
                 MsgBox("全局終了です。あなたは３位でした", MsgBoxStyle.Information)
-            ElseIf wray(3) = A_Point Then
+            ElseIf SortedPoints(3) = A_Point Then
                 MsgBox("全局終了です。あなたは４位でした", MsgBoxStyle.Information)
             End If
             ' The program exits after the final rank is shown; no new game is started.
